@@ -3,7 +3,6 @@ Namespace My
     Partial Friend Class MyApplication
 
         Public Sub New()
-            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.SaveMySettingsOnExit = True
         End Sub
 
